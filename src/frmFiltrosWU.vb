@@ -131,9 +131,9 @@ Partial Friend Class frmFiltrosWU
                 dt2.Rows.Add(DR2)
             Loop
             With lstReferencias
-                lstReferencias.DataSource = dt
                 lstReferencias.DisplayMember = "ReferenciaExterna"
                 lstReferencias.ValueMember = "Referencia"
+                lstReferencias.DataSource = dt
             End With
             ' Selecting the first item triggers SelectedIndexChanged, which loads its applications
             ' and pictures.

@@ -8,6 +8,8 @@ Namespace Global.System.Data.OleDb
     Friend Module JetSql
 
         Private ReadOnly Crosstab As New Regex("^\s*TRANSFORM\s+(?<agg>.+?)(?:\s+AS\s+(?:\[[^\]]*\]|\w+))?\s+SELECT\s+(?<cols>.+?)\s+FROM\s+(?<rest>.+?)\s+PIVOT\s+(?<pivot>.+?)\s+IN\s*\((?<vals>[^)]*)\)\s*$", RegexOptions.IgnoreCase Or RegexOptions.Singleline)
+        Private ReadOnly Lista As New Regex("^(?<inicio>\s*SELECT\s+)(?<cols>.+?)(?<fim>\s+FROM\s.*)$", RegexOptions.IgnoreCase Or RegexOptions.Singleline)
+        Private ReadOnly Qualificada As New Regex("(?<=^|,)\s*(?:\w+|\[[^\]]+\])\.(?<nome>\w+|\[[^\]]+\])\s*(?=,|$)")
         Private ReadOnly Funcoes As New Regex("\G(?<!\w)(?<nome>Year|IsNull)\s*\(", RegexOptions.IgnoreCase)
 
         Public Function ParaSqlite(ByVal sql As String) As String
@@ -20,6 +22,12 @@ Namespace Global.System.Data.OleDb
                     Colunas.Append(", " & M.Groups("agg").Value & " FILTER (WHERE " & M.Groups("pivot").Value & " = " & Valor.Trim() & ") AS [" & Valor.Trim() & "]")
                 Next
                 sql = "SELECT " & Colunas.ToString() & " FROM " & M.Groups("rest").Value
+            End If
+            ' Jet names a column Tabela.Coluna of the select list "Coluna"; SQLite may not, where
+            ' joins are nested, so such a column is given that name.
+            M = Lista.Match(sql)
+            If M.Success Then
+                sql = M.Groups("inicio").Value & Qualificada.Replace(M.Groups("cols").Value, "$0 AS ${nome}") & M.Groups("fim").Value
             End If
             Return Traduz(sql)
         End Function

@@ -139,6 +139,9 @@ Namespace Global.System.Data.OleDb
         End Sub
 
         Public Function Fill(ByVal dataSet As DataSet, ByVal srcTable As String) As Integer
+            ' Under Mono, a DataGrid bound to a table that was emptied loses its rows when rows are
+            ' added again; an empty table is therefore filled anew, so the form binds a new one.
+            If dataSet.Tables.Contains(srcTable) AndAlso dataSet.Tables(srcTable).Rows.Count = 0 Then dataSet.Tables.Remove(srcTable)
             Try
                 Return New SqliteDataAdapter(SelectCommand.ParaSqlite()).Fill(dataSet, srcTable)
             Catch ex As SqliteException

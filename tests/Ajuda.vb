@@ -44,6 +44,7 @@ Module Ajuda
         PubIdioma = CStr(1)
         Mensagens.Clear()
         Esperas.Clear()
+        Vigia.Stop()
         Vigia.Start()
         Dim Menu As New frmMenu
         Menu.Show()
@@ -62,6 +63,16 @@ Module Ajuda
     ''' <summary>A click on any control, as the user's.</summary>
     Public Sub Clica(ByVal controlo As Control)
         GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(controlo, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>A click of the mouse on a cell of a grid.</summary>
+    Public Sub ClicaCelula(ByVal grelha As DataGrid, ByVal linha As Integer, ByVal coluna As Integer)
+        grelha.Focus()
+        Dim Celula As Drawing.Rectangle = grelha.GetCellBounds(linha, coluna)
+        Dim Rato As New MouseEventArgs(MouseButtons.Left, 1, Celula.X + 2, Celula.Y + 2, 0)
+        For Each Nome As String In {"OnMouseDown", "OnMouseUp"}
+            GetType(DataGrid).GetMethod(Nome, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(grelha, {Rato})
+        Next
     End Sub
 
     ''' <summary>
