@@ -13,6 +13,28 @@ Module Ajuda
     Private WithEvents Vigia As New Timer With {.Interval = 100}
     Private ReadOnly Esperas As New List(Of Func(Of Form, Boolean))
 
+    ''' <summary>
+    ''' A program named xdg-open, first on the PATH, that notes what the program hands to the system
+    ''' (Mono's Process.Start of a file, an address or "mailto:") in Entregas.
+    ''' </summary>
+    Private ReadOnly Entregas As String = InstalaXdgOpen()
+
+    Private Function InstalaXdgOpen() As String
+        Dim Pasta As String = Path.Combine(Path.GetTempPath(), "teldator-xdg-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(Pasta)
+        Dim Programa As String = Path.Combine(Pasta, "xdg-open")
+        File.WriteAllText(Programa, "#!/bin/sh" & vbLf & "printf '%s\n' ""$@"" >> """ & Pasta & "/entregas""" & vbLf)
+        Shell("chmod +x " & Programa, AppWinStyle.Hide, True)
+        Environment.SetEnvironmentVariable("PATH", Pasta & ":" & Environment.GetEnvironmentVariable("PATH"))
+        Return Path.Combine(Pasta, "entregas")
+    End Function
+
+    ''' <summary>What the program handed to the system since the menu was started.</summary>
+    Public Function Entregues() As String()
+        Threading.Thread.Sleep(500)
+        Return If(File.Exists(Entregas), File.ReadAllLines(Entregas), {})
+    End Function
+
     Private Function Fonte(ByVal nome As String) As String
         Dim Pasta As String = AppDomain.CurrentDomain.BaseDirectory
         Do Until File.Exists(Path.Combine(Pasta, "src", "CNCLDATA.sql"))
@@ -41,6 +63,7 @@ Module Ajuda
             End Using
         End Using
         Directory.SetCurrentDirectory(Pasta)
+        File.Delete(Entregas)
         PubIdioma = CStr(1)
         Mensagens.Clear()
         Esperas.Clear()
@@ -83,7 +106,17 @@ Module Ajuda
         Esperas.Add(Function(F As Form)
                         If Not TypeOf F Is T OrElse Not F.Visible Then Return False
                         accao(DirectCast(F, T))
-                        F.Close()
+                        If F.Visible Then F.Close()
+                        Return True
+                    End Function)
+    End Sub
+
+    ''' <summary>Answers the next InputBox with texto and OK.</summary>
+    Public Sub ResponderInputBox(ByVal texto As String)
+        Esperas.Add(Function(F As Form)
+                        If F.GetType() IsNot GetType(Form) OrElse Not F.Visible Then Return False
+                        F.Controls.OfType(Of TextBox)().Single().Text = texto
+                        F.Controls.OfType(Of Button)().Single(Function(B) B.Text = "OK").PerformClick()
                         Return True
                     End Function)
     End Sub
