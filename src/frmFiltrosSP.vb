@@ -136,7 +136,7 @@ Public Class frmFiltrosSP
             ValorMedida.Text = ""
           End If
         End If
-        Select Case OpcaoMedida
+        Select Case If(ValorMedida.Text = "", 0, OpcaoMedida)
           Case 1
             StrOpcaoMedida = " AND Filtros.A >= " & CStr(Lower) & " AND Filtros.A <=" & CStr(Upper)
           Case 2

@@ -15,7 +15,7 @@ Module Ajuda
 
     ''' <summary>
     ''' A program named xdg-open, first on the PATH, that notes what the program hands to the system
-    ''' (Mono's Process.Start of a file, an address or "mailto:") in Entregas.
+    ''' (a file, an address or "mailto:") in Entregas and, as xdg-open does, fails on a missing file.
     ''' </summary>
     Private ReadOnly Entregas As String = InstalaXdgOpen()
 
@@ -23,7 +23,7 @@ Module Ajuda
         Dim Pasta As String = Path.Combine(Path.GetTempPath(), "teldator-xdg-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(Pasta)
         Dim Programa As String = Path.Combine(Pasta, "xdg-open")
-        File.WriteAllText(Programa, "#!/bin/sh" & vbLf & "printf '%s\n' ""$@"" >> """ & Pasta & "/entregas""" & vbLf)
+        File.WriteAllText(Programa, "#!/bin/sh" & vbLf & "printf '%s\n' ""$@"" >> """ & Pasta & "/entregas""" & vbLf & "case ""$1"" in /*) [ -e ""$1"" ] || exit 2;; esac" & vbLf)
         Shell("chmod +x " & Programa, AppWinStyle.Hide, True)
         Environment.SetEnvironmentVariable("PATH", Pasta & ":" & Environment.GetEnvironmentVariable("PATH"))
         Return Path.Combine(Pasta, "entregas")
