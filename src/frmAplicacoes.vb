@@ -553,10 +553,10 @@ Friend Class frmAplicacoes
                 FiltrosForm.ShowDialog()
                 Me.Cursor = Cursors.Default
 
-                ' In preselected mode, this screen closes once the detail dialog returns.
+                ' In preselected mode, this screen closes once the detail dialog returns, after the
+                ' grid has finished moving its current cell.
                 If PubCodigoMarcaVE > 0 Then
-                    Me.Dispose(False)
-                    Me.Close()
+                    Me.BeginInvoke(New MethodInvoker(AddressOf Close))
                 End If
             End If
 

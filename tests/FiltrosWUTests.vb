@@ -56,6 +56,12 @@ Public Class FiltrosWUTests
         Assert.Equal({1, 1, 1}, {Aplicacoes.lstMarcas.Items.Count, Aplicacoes.lstModelos.Items.Count, CType(Aplicacoes.grdAplicacoes.DataSource, DataTable).Rows.Count})
         Assert.Equal(2, CType(Aplicacoes.grdFiltros.DataSource, DataTable).Rows.Count)
         Assert.False(Aplicacoes.picCarro.Enabled Or Aplicacoes.picBus.Enabled Or Aplicacoes.picMoto.Enabled Or Aplicacoes.picMotores.Enabled)
+        Dim Vistas As New List(Of String)
+        QuandoAbrir(Of frmFiltrosSP)(Sub(F) Vistas.Add(F.txtReferencia.Text))
+        ClicaCelula(Aplicacoes.grdFiltros, 0, 4)
+        Application.DoEvents()
+        Assert.Equal({"AC 300"}, Vistas)
+        Assert.False(Aplicacoes.Visible)
         Assert.Empty(Mensagens)
     End Sub
 
