@@ -144,7 +144,7 @@ Partial Class frmOutros
         Me.grdAbolidos.CaptionVisible = False
         Me.grdAbolidos.DataMember = ""
         Me.grdAbolidos.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.grdAbolidos.ForeColor = System.Drawing.Color.White
+        Me.grdAbolidos.ForeColor = System.Drawing.SystemColors.WindowText
         Me.grdAbolidos.HeaderBackColor = System.Drawing.Color.FromArgb(CType(CType(1, Byte), Integer), CType(CType(168, Byte), Integer), CType(CType(220, Byte), Integer))
         Me.grdAbolidos.HeaderFont = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.grdAbolidos.HeaderForeColor = System.Drawing.SystemColors.ControlText
