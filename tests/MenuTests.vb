@@ -33,4 +33,12 @@ Public Class MenuTests
         Assert.False(IO.File.Exists("CNCLDATA.MDB"))
     End Sub
 
+    <Fact>
+    Public Sub ADatabaseErrorReachesTheFormsSqlErrorBranch()
+        AbreMenu("DROP TABLE TiposFiltro;").btnEspecificacoes.PerformClick()
+        Assert.Single(Mensagens)
+        Assert.StartsWith("Populate Specs SQL Error: ", Mensagens(0))
+        Assert.Contains("no such table: TiposFiltro", Mensagens(0))
+    End Sub
+
 End Class
