@@ -111,6 +111,14 @@ Module Ajuda
                     End Function)
     End Sub
 
+    ''' <summary>
+    ''' Notes in vistas the next specification window opened as a dialog: its reference, whether
+    ''' that is read-only, and its rows.
+    ''' </summary>
+    Public Sub NotaEspecificacao(ByVal vistas As List(Of String))
+        QuandoAbrir(Of frmFiltrosSP)(Sub(F) vistas.Add(F.txtReferencia.Text & "|" & F.txtReferencia.ReadOnly & "|" & CType(F.grdSpecs.DataSource, DataTable).Rows.Count))
+    End Sub
+
     ''' <summary>Answers the next InputBox with texto and OK.</summary>
     Public Sub ResponderInputBox(ByVal texto As String)
         Esperas.Add(Function(F As Form)

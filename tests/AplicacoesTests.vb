@@ -35,12 +35,11 @@ Public Class AplicacoesTests
         Form.lstModelos.SelectedIndex = 1
         ClicaCelula(Form.grdAplicacoes, 1, 0)
         Dim Vistas As New List(Of String)
-        QuandoAbrir(Of frmFiltrosSP)(Sub(F) Vistas.Add(F.txtReferencia.Text & "|" & F.txtReferencia.ReadOnly & "|" & CType(F.grdSpecs.DataSource, DataTable).Rows.Count))
+        NotaEspecificacao(Vistas)
         ClicaCelula(Form.grdFiltros, 1, 5)
         ClicaCelula(Form.grdFiltros, 1, 1)
         Assert.Empty(Vistas)
         ClicaCelula(Form.grdFiltros, 0, 3)
-        Assert.Empty(Mensagens)
         Assert.Equal({"AC 200|True|1"}, Vistas)
         Assert.Empty(Mensagens)
     End Sub

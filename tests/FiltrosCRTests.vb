@@ -42,11 +42,11 @@ Public Class FiltrosCRTests
         Dim Form As frmFiltrosCR = AbreEquivalencias()
         Form.RefInput.Text = "r-52"
         Dim Vistas As New List(Of String)
-        QuandoAbrir(Of frmFiltrosSP)(Sub(F) Vistas.Add(F.txtReferencia.Text & "|" & CType(F.grdSpecs.DataSource, DataTable).Rows.Count))
+        NotaEspecificacao(Vistas)
         ClicaCelula(Form.grdEquis, 1, 1)
         Assert.Empty(Vistas)
         ClicaCelula(Form.grdEquis, 1, 2)
-        Assert.Equal({"AC 210|1"}, Vistas)
+        Assert.Equal({"AC 210|True|1"}, Vistas)
         Assert.Empty(Mensagens)
     End Sub
 

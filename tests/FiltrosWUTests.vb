@@ -40,9 +40,9 @@ Public Class FiltrosWUTests
         Dim Form As frmFiltrosWU = Aberto(Of frmFiltrosWU)()
         Form.lstReferencias.SelectedIndex = 4
         Dim Vistas As New List(Of String)
-        QuandoAbrir(Of frmFiltrosSP)(Sub(F) Vistas.Add(F.txtReferencia.Text & "|" & CType(F.grdSpecs.DataSource, DataTable).Rows.Count))
+        NotaEspecificacao(Vistas)
         Form.btnEspecificacoes.PerformClick()
-        Assert.Equal({"AC 300|1"}, Vistas)
+        Assert.Equal({"AC 300|True|1"}, Vistas)
     End Sub
 
     <Fact>
@@ -57,10 +57,10 @@ Public Class FiltrosWUTests
         Assert.Equal(2, CType(Aplicacoes.grdFiltros.DataSource, DataTable).Rows.Count)
         Assert.False(Aplicacoes.picCarro.Enabled Or Aplicacoes.picBus.Enabled Or Aplicacoes.picMoto.Enabled Or Aplicacoes.picMotores.Enabled)
         Dim Vistas As New List(Of String)
-        QuandoAbrir(Of frmFiltrosSP)(Sub(F) Vistas.Add(F.txtReferencia.Text))
+        NotaEspecificacao(Vistas)
         ClicaCelula(Aplicacoes.grdFiltros, 0, 4)
         Application.DoEvents()
-        Assert.Equal({"AC 300"}, Vistas)
+        Assert.Equal({"AC 300|True|1"}, Vistas)
         Assert.False(Aplicacoes.Visible)
         Assert.Empty(Mensagens)
     End Sub

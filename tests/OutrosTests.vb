@@ -32,14 +32,14 @@ Public Class OutrosTests
     Public Sub AReplacementAndTheSelectedNewReferenceOpenTheirSpecification()
         Dim Form As frmOutros = AbreNovidades(AbreMenu())
         Dim Vistas As New List(Of String)
-        QuandoAbrir(Of frmFiltrosSP)(Sub(F) Vistas.Add(F.txtReferencia.Text & "|" & CType(F.grdSpecs.DataSource, DataTable).Rows.Count))
+        NotaEspecificacao(Vistas)
         ClicaCelula(Form.grdAbolidos, 1, 2)
         ClicaCelula(Form.grdAbolidos, 0, 0)
         Assert.Empty(Vistas)
         ClicaCelula(Form.grdAbolidos, 0, 2)
-        QuandoAbrir(Of frmFiltrosSP)(Sub(F) Vistas.Add(F.txtReferencia.Text & "|" & CType(F.grdSpecs.DataSource, DataTable).Rows.Count))
+        NotaEspecificacao(Vistas)
         Form.btnEspecificacoes.PerformClick()
-        Assert.Equal({"AC 200|1", "AC 110|1"}, Vistas)
+        Assert.Equal({"AC 200|True|1", "AC 110|True|1"}, Vistas)
         Assert.Empty(Mensagens)
     End Sub
 
