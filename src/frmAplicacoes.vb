@@ -28,8 +28,8 @@ Friend Class frmAplicacoes
     Protected Const FiltrosTName As String = "Filtros"
 
     ''' <summary>
-    ''' Stay False until the first list has been bound. Selection changes raised while that first
-    ''' binding happens do not start a model or variant query.
+    ''' False while a list is being bound. Selection changes raised while that binding happens do
+    ''' not start a model or variant query.
     ''' </summary>
     Public ListaMarcasOK As Boolean = False
     Public ListaModelosOK As Boolean = False
@@ -125,6 +125,7 @@ Friend Class frmAplicacoes
                 Marcas.Rows.Add(RowM)
             Loop
 
+            ListaMarcasOK = False
             With lstMarcas
                 .DataSource = Marcas
                 .ValueMember = "Codigo da MarcaVE"
@@ -190,6 +191,7 @@ Friend Class frmAplicacoes
                 Modelos.Rows.Add(RowMD)
             Loop
 
+            ListaModelosOK = False
             With lstModelos
                 .DataSource = Modelos
                 .DisplayMember = "Modelo"
@@ -516,8 +518,12 @@ Friend Class frmAplicacoes
     End Sub
 
     Private Sub SincronizaFiltros()
-        ' CurrentRowIndex is -1 when the grid has no rows, and then there is no variant to query.
-        If grdAplicacoes.CurrentRowIndex = -1 Then Exit Sub
+        ' With no variant row there is no variant to query, and the filter grid is emptied. Mono's
+        ' grid gives row 0, not -1, when its table is empty.
+        If grdAplicacoes.CurrentRowIndex = -1 OrElse AplicacoesDS.Tables(AplicacoesTName).Rows.Count = 0 Then
+            FiltrosDS.Clear()
+            Exit Sub
+        End If
 
         ' Index 3 is the Codigo do tipo column set up in FormatGridAplicacoes.
         CodigoTipo = grdAplicacoes.Item(grdAplicacoes.CurrentRowIndex, 3)
@@ -551,6 +557,7 @@ Friend Class frmAplicacoes
                 Me.Cursor = Cursors.WaitCursor
                 Dim FiltrosForm As New frmFiltrosSP
                 FiltrosForm.ShowDialog()
+                FiltrosForm.Dispose()
                 Me.Cursor = Cursors.Default
 
                 ' In preselected mode, this screen closes once the detail dialog returns, after the

@@ -373,6 +373,7 @@ Friend Class frmFiltrosCR
             Cursor = System.Windows.Forms.Cursors.WaitCursor
             frm = New frmFiltrosSP
             frm.ShowDialog()
+            frm.Dispose()
             Cursor = System.Windows.Forms.Cursors.Default
         End If
     End Sub
@@ -460,7 +461,7 @@ Friend Class frmFiltrosCR
             NewProcess.Start()
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Imprimir General Error")
         End Try
         Cursor = System.Windows.Forms.Cursors.Default
     End Sub
@@ -519,6 +520,7 @@ Friend Class frmFiltrosCR
             'Recordset
             ur = ue.ExecuteReader()
 
+            Init_ref()
             While ur.Read
 
                 If I > lpp * 4 - 1 Then

@@ -207,6 +207,8 @@ Public Class frmFiltrosSP
 
     ' Images are cleared before anything else. A row with no picture, or a file that fails to
     ' load, then shows none rather than the previous row's.
+    If Image1.Image IsNot Nothing Then Image1.Image.Dispose()
+    If Image2.Image IsNot Nothing Then Image2.Image.Dispose()
     Image1.Image = Nothing
     Image2.Image = Nothing
     i = grdSpecs.CurrentRowIndex
@@ -214,6 +216,17 @@ Public Class frmFiltrosSP
 
     Try
       rowRef = grdSpecs.CurrentCell.RowNumber
+
+      ' Disabled until this row proves it has a non-empty assembly path.
+      btnMontagem.Enabled = False
+
+      If Not IsDBNull(grdSpecs.Item(rowRef, 15)) Then
+        MontagemFile = Trim(CStr(grdSpecs.Item(rowRef, 15)))
+        If MontagemFile <> "" Then
+          MontagemFile = CurDir() & Trim(CStr(grdSpecs.Item(rowRef, 15)))
+          btnMontagem.Enabled = True
+        End If
+      End If
 
       'Ref
       If Not IsDBNull(grdSpecs.Item(rowRef, 13)) Then
@@ -226,17 +239,6 @@ Public Class frmFiltrosSP
       If Not IsDBNull(grdSpecs.Item(rowRef, 14)) Then
         ImageFicheiro = CurDir() & Trim(CStr(grdSpecs.Item(rowRef, 14)))
         Image2.Image = Image.FromFile(ImageFicheiro) 'Target image file
-      End If
-
-      ' Disabled until this row proves it has a non-empty assembly path.
-      btnMontagem.Enabled = False
-
-      If Not IsDBNull(grdSpecs.Item(rowRef, 15)) Then
-        MontagemFile = Trim(CStr(grdSpecs.Item(rowRef, 15)))
-        If MontagemFile <> "" Then
-          MontagemFile = CurDir() & Trim(CStr(grdSpecs.Item(rowRef, 15)))
-          btnMontagem.Enabled = True
-        End If
       End If
 
     Catch e As Exception

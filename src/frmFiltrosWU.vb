@@ -69,6 +69,7 @@ Partial Friend Class frmFiltrosWU
             Me.Cursor = System.Windows.Forms.Cursors.WaitCursor
             PesquisarForm = New frmFiltrosSP()
             PesquisarForm.ShowDialog()
+            PesquisarForm.Dispose()
             Me.Cursor = System.Windows.Forms.Cursors.Default
             ' The form closes only if PubReferencia still holds a value after the dialog returns.
             If PubReferencia <> "" Then
@@ -322,6 +323,8 @@ Partial Friend Class frmFiltrosWU
     End Sub
 
     Private Sub lstReferencias_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lstReferencias.SelectedIndexChanged
+        If Image1.Image IsNot Nothing Then Image1.Image.Dispose()
+        If Image2.Image IsNot Nothing Then Image2.Image.Dispose()
         Image1.Image = Nothing
         Image2.Image = Nothing
         If lstReferencias.SelectedIndex = -1 Then Exit Sub
@@ -361,7 +364,12 @@ Partial Friend Class frmFiltrosWU
         SincronizaNotas()
     End Sub
     Private Sub SincronizaNotas()
-        If grdAplicacoes.CurrentRowIndex = -1 Then Exit Sub
+        ' With no application row there are no notes, and the notes grid is emptied. Mono's grid
+        ' gives row 0, not -1, when its table is empty.
+        If grdAplicacoes.CurrentRowIndex = -1 OrElse AplicacoesDS.Tables(AplicacoesTName).Rows.Count = 0 Then
+            NotasDS.Clear()
+            Exit Sub
+        End If
         ' Index 3 must point at the type code. The fourth field of the query and the fourth column
         ' style both carry it, so reordering either the SELECT list or the column styles can break
         ' this.
@@ -377,12 +385,12 @@ Partial Friend Class frmFiltrosWU
         Dim PesquisarForm As frmAplicacoes
         Dim reg As Integer
         reg = grdAplicacoes.CurrentRowIndex
-        If reg = -1 Then Exit Sub
+        If reg = -1 OrElse AplicacoesDS.Tables(0).Rows.Count = 0 Then Exit Sub
         ' The codes are handed to frmAplicacoes through public variables, so they must be set
         ' before that form is created.
-        PubCodigoMarcaVE = AplicacoesDS.Tables(0).Rows(reg).Item("Codigo da marcaVE")
-        PubCodigoModelo = AplicacoesDS.Tables(0).Rows(reg).Item("Codigo do modelo")
-        PubCodigoTipo = AplicacoesDS.Tables(0).Rows(reg).Item("Codigo do Tipo")
+        PubCodigoMarcaVE = AplicacoesDS.Tables(0).DefaultView(reg).Item("Codigo da marcaVE")
+        PubCodigoModelo = AplicacoesDS.Tables(0).DefaultView(reg).Item("Codigo do modelo")
+        PubCodigoTipo = AplicacoesDS.Tables(0).DefaultView(reg).Item("Codigo do Tipo")
         Me.Cursor = System.Windows.Forms.Cursors.WaitCursor
         PesquisarForm = New frmAplicacoes()
         ' Show does not wait, so the lines below run while the vehicle form is already open.

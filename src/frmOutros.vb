@@ -251,6 +251,7 @@ Public Class frmOutros
                 Me.Cursor = Cursors.WaitCursor
                 Window = New frmFiltrosSP
                 Window.ShowDialog()
+                Window.Dispose()
                 Me.Cursor = System.Windows.Forms.Cursors.Default
             End If
         End If
@@ -275,6 +276,7 @@ Public Class frmOutros
             Me.Cursor = Cursors.WaitCursor
             Window = New frmFiltrosSP
             Window.ShowDialog()
+            Window.Dispose()
             Me.Cursor = System.Windows.Forms.Cursors.Default
         End If
 

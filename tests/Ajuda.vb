@@ -88,10 +88,11 @@ Module Ajuda
         GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(controlo, {EventArgs.Empty})
     End Sub
 
-    ''' <summary>A click of the mouse on a cell of a grid.</summary>
+    ''' <summary>A click of the mouse on a cell of a grid, or on a column's header where linha is -1.</summary>
     Public Sub ClicaCelula(ByVal grelha As DataGrid, ByVal linha As Integer, ByVal coluna As Integer)
         grelha.Focus()
-        Dim Celula As Drawing.Rectangle = grelha.GetCellBounds(linha, coluna)
+        Dim Celula As Drawing.Rectangle = grelha.GetCellBounds(Math.Max(linha, 0), coluna)
+        If linha = -1 Then Celula.Y -= 5
         Dim Rato As New MouseEventArgs(MouseButtons.Left, 1, Celula.X + 2, Celula.Y + 2, 0)
         For Each Nome As String In {"OnMouseDown", "OnMouseUp"}
             GetType(DataGrid).GetMethod(Nome, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(grelha, {Rato})

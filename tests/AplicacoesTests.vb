@@ -13,8 +13,10 @@ Public Class AplicacoesTests
     Public Sub ChoosingClassMakeAndModelListsVehiclesAndTheirFilters()
         AbreMenu().btnAplicacoes.PerformClick()
         Dim Form As frmAplicacoes = Aberto(Of frmAplicacoes)()
+        Clica(Form.picBus)
         Clica(Form.picCarro)
         Assert.Equal({"AURA", "VOLTA"}, Textos(Form.lstMarcas, Form.lstMarcas.Items))
+        Assert.Empty(Form.lstModelos.Items)
         Assert.Equal(BorderStyle.Fixed3D, Form.picCarro.BorderStyle)
         Form.lstMarcas.SelectedIndex = 1
         Assert.Equal({"Berlina", "Sprint"}, Textos(Form.lstModelos, Form.lstModelos.Items))
@@ -23,6 +25,9 @@ Public Class AplicacoesTests
         Assert.Equal({"||AC 110|AC 210||"}, Linhas(Form.grdFiltros, 6))
         ClicaCelula(Form.grdAplicacoes, 1, 0)
         Assert.Equal({"Até chassis 54321|2003-2005|AC 100|AC 200|AC 300|AC 400", "Desde chassis 54322|2005-2008|AC 100|AC 210|AC 300|"}, Linhas(Form.grdFiltros, 6))
+        Form.lstMarcas.SelectedIndex = 0
+        Assert.Equal({"Compacto"}, Textos(Form.lstModelos, Form.lstModelos.Items))
+        Assert.Equal(2, Linhas(Form.grdFiltros, 6).Length)
         Assert.Empty(Mensagens)
     End Sub
 
@@ -46,12 +51,14 @@ Public Class AplicacoesTests
 
     <Fact>
     Public Sub OnlyActiveFiltersAndOnlyMakesOfTheChosenClassAreListed()
-        AbreMenu().btnAplicacoes.PerformClick()
+        AbreMenu("INSERT INTO Modelos VALUES (14, 2, 'Zeta');").btnAplicacoes.PerformClick()
         Dim Form As frmAplicacoes = Aberto(Of frmAplicacoes)()
         Clica(Form.picCarro)
         Form.lstMarcas.SelectedIndex = 0
         Form.lstModelos.SelectedIndex = 0
         Assert.Equal({"|2008-2014|AC 100|||"}, Linhas(Form.grdFiltros, 6))
+        Form.lstModelos.SelectedIndex = 1
+        Assert.Empty(Linhas(Form.grdFiltros, 6))
         Clica(Form.picBus)
         Assert.Equal({"TRUCKO"}, Textos(Form.lstMarcas, Form.lstMarcas.Items))
         Assert.Equal(BorderStyle.None, Form.picCarro.BorderStyle)

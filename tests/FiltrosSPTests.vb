@@ -4,8 +4,8 @@ Public Class FiltrosSPTests
         Return CType(Form.grdSpecs.DataSource, DataTable).Rows.Cast(Of DataRow)().Select(Function(R) CStr(R("Referencia externa"))).ToArray()
     End Function
 
-    Private Shared Function AbreEspecificacao() As frmFiltrosSP
-        AbreMenu().btnEspecificacoes.PerformClick()
+    Private Shared Function AbreEspecificacao(Optional ByVal extraSql As String = "") As frmFiltrosSP
+        AbreMenu(extraSql).btnEspecificacoes.PerformClick()
         Return Aberto(Of frmFiltrosSP)()
     End Function
 
@@ -78,7 +78,7 @@ Public Class FiltrosSPTests
 
     <Fact>
     Public Sub TheCurrentRowShowsItsPicturesCopiesAMeasureAndOffersItsAssembly()
-        Dim Form As frmFiltrosSP = AbreEspecificacao()
+        Dim Form As frmFiltrosSP = AbreEspecificacao("UPDATE Filtros SET Imagem = '/imagens/em_falta.png' WHERE Referencia = 'F002';")
         Assert.NotNull(Form.Image1.Image)
         Assert.NotNull(Form.Image2.Image)
         Assert.True(Form.btnMontagem.Enabled)
@@ -86,6 +86,7 @@ Public Class FiltrosSPTests
         Assert.Equal({IO.Path.GetFullPath("imagens/montagem_F001.png")}, Entregues())
         ClicaCelula(Form.grdSpecs, 2, 1)
         Assert.Equal("76", Form.ValorMedida.Text)
+        Assert.Null(Form.Image1.Image)
         Assert.False(Form.btnMontagem.Enabled)
         ClicaCelula(Form.grdSpecs, 5, 0)
         Assert.False(Form.btnMontagem.Enabled)

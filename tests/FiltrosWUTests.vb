@@ -6,10 +6,10 @@ Public Class FiltrosWUTests
 
     <Fact>
     Public Sub TheSelectedReferenceShowsItsVehiclesNotesAndPictures()
-        AbreMenu().btnAplicarefer.PerformClick()
+        AbreMenu("INSERT INTO Filtros (Referencia, [Codigo TipoFiltro], Activo) VALUES ('F009', 4, TRUE); INSERT INTO Equivalencias VALUES ('F009', 1, 'AC 500');").btnAplicarefer.PerformClick()
         Dim Form As frmFiltrosWU = Aberto(Of frmFiltrosWU)()
         Assert.Empty(Mensagens)
-        Assert.Equal({"AC 100", "AC 110", "AC 200", "AC 210", "AC 300", "AC 400"}, Referencias(Form))
+        Assert.Equal({"AC 100", "AC 110", "AC 200", "AC 210", "AC 300", "AC 400", "AC 500"}, Referencias(Form))
         Assert.Equal(0, Form.lstReferencias.SelectedIndex)
         Dim Veiculos As DataTable = CType(Form.grdAplicacoes.DataSource, DataTable)
         Assert.Equal({"AURA Compacto Compacto 1.0|2008-2014|Gasolina 1.0 68cv", "VOLTA Sprint Sprint 1.5 D|2003-2008|Diesel 1.5 75cv", "VOLTA Sprint Sprint 1.5 D|2003-2008|Diesel 1.5 75cv"},
@@ -21,6 +21,10 @@ Public Class FiltrosWUTests
         ClicaCelula(Form.grdAplicacoes, 1, 0)
         Notas = CType(Form.grdNotas.DataSource, DataTable)
         Assert.Equal({"Até chassis 54321|2003-2005", "Desde chassis 54322|2005-2008"}, Notas.Rows.Cast(Of DataRow)().Select(Function(R) R("Notas") & "|" & R("Ano")).ToArray())
+        Form.lstReferencias.SelectedIndex = 6
+        Assert.Empty(CType(Form.grdNotas.DataSource, DataTable).Rows)
+        Form.btnAplicacoes.PerformClick()
+        Assert.Empty(Abertos(Of frmAplicacoes)())
         Assert.Empty(Mensagens)
     End Sub
 
@@ -49,7 +53,8 @@ Public Class FiltrosWUTests
     Public Sub VehicleOpensTheApplicationsOnThatVehicleWithItsFilters()
         AbreMenu().btnAplicarefer.PerformClick()
         Dim Form As frmFiltrosWU = Aberto(Of frmFiltrosWU)()
-        ClicaCelula(Form.grdAplicacoes, 1, 0)
+        ClicaCelula(Form.grdAplicacoes, -1, 2)
+        ClicaCelula(Form.grdAplicacoes, 0, 0)
         Form.btnAplicacoes.PerformClick()
         Dim Aplicacoes As frmAplicacoes = Aberto(Of frmAplicacoes)()
         Assert.Equal({"VOLTA", "Sprint", "Sprint 1.5 D"}, {Aplicacoes.lstMarcas.GetItemText(Aplicacoes.lstMarcas.Items(0)), Aplicacoes.lstModelos.GetItemText(Aplicacoes.lstModelos.Items(0)), CStr(Aplicacoes.grdAplicacoes.Item(0, 0))})
