@@ -13,7 +13,7 @@ Partial Class frmOutros
     Friend WithEvents lstNovidades As System.Windows.Forms.ListBox
     Friend WithEvents grdAbolidos As System.Windows.Forms.DataGrid
     Public WithEvents btnEspecificacoes As System.Windows.Forms.Button
-    Public WithEvents Command6 As System.Windows.Forms.Button
+    Public WithEvents btnUP As System.Windows.Forms.Button
     Public WithEvents btnDown As System.Windows.Forms.Button
     Public WithEvents Logo As System.Windows.Forms.PictureBox
 	'NOTE: The following procedure is required by the Windows Form Designer
@@ -31,7 +31,7 @@ Partial Class frmOutros
         Me.lstNovidades = New System.Windows.Forms.ListBox
         Me.grdAbolidos = New System.Windows.Forms.DataGrid
         Me.btnEspecificacoes = New System.Windows.Forms.Button
-        Me.Command6 = New System.Windows.Forms.Button
+        Me.btnUP = New System.Windows.Forms.Button
         Me.btnDown = New System.Windows.Forms.Button
         Me.Logo = New System.Windows.Forms.PictureBox
         CType(Me.grdAbolidos, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -168,19 +168,19 @@ Partial Class frmOutros
         Me.btnEspecificacoes.TabStop = False
         Me.btnEspecificacoes.Text = "Especificações"
         '
-        'Command6
+        'btnUP
         '
-        Me.Command6.BackColor = System.Drawing.Color.WhiteSmoke
-        Me.Command6.Cursor = System.Windows.Forms.Cursors.Default
-        Me.Command6.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Command6.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.Command6.Image = CType(resources.GetObject("Command6.Image"), System.Drawing.Image)
-        Me.Command6.Location = New System.Drawing.Point(154, 65)
-        Me.Command6.Name = "Command6"
-        Me.Command6.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Command6.Size = New System.Drawing.Size(20, 28)
-        Me.Command6.TabIndex = 14
-        Me.Command6.TextAlign = System.Drawing.ContentAlignment.BottomCenter
+        Me.btnUP.BackColor = System.Drawing.Color.WhiteSmoke
+        Me.btnUP.Cursor = System.Windows.Forms.Cursors.Default
+        Me.btnUP.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnUP.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.btnUP.Image = CType(resources.GetObject("btnUP.Image"), System.Drawing.Image)
+        Me.btnUP.Location = New System.Drawing.Point(154, 65)
+        Me.btnUP.Name = "btnUP"
+        Me.btnUP.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.btnUP.Size = New System.Drawing.Size(20, 28)
+        Me.btnUP.TabIndex = 14
+        Me.btnUP.TextAlign = System.Drawing.ContentAlignment.BottomCenter
         '
         'btnDown
         '
@@ -213,7 +213,7 @@ Partial Class frmOutros
         Me.ClientSize = New System.Drawing.Size(900, 655)
         Me.Controls.Add(Me.Logo)
         Me.Controls.Add(Me.btnDown)
-        Me.Controls.Add(Me.Command6)
+        Me.Controls.Add(Me.btnUP)
         Me.Controls.Add(Me.btnEspecificacoes)
         Me.Controls.Add(Me.grdAbolidos)
         Me.Controls.Add(Me.lstNovidades)

@@ -291,7 +291,7 @@ Public Class frmOutros
         Call PopulateNovidades()
     End Sub
 
-    Private Sub btnUP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Command6.Click
+    Private Sub btnUP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUP.Click
         Dim Ano1 As Integer
 
         Ano1 = CInt(Ano.Text) + 1

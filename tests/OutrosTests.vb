@@ -22,7 +22,7 @@ Public Class OutrosTests
         Form.btnDown.PerformClick()
         Assert.Equal("2025", Form.Ano.Text)
         Assert.Empty(Novidades(Form))
-        Form.Command6.PerformClick()
+        Form.btnUP.PerformClick()
         Assert.Equal({"AC 110"}, Novidades(Form))
         Assert.Equal({"AC 190|30/06/2025|AC 200", "AC 290|31/12/2024|"}, Enumerable.Range(0, 2).Select(Function(L) CStr(Form.grdAbolidos.Item(L, 0) & "|" & Format(Form.grdAbolidos.Item(L, 1), "dd/MM/yyyy") & "|" & Form.grdAbolidos.Item(L, 2).ToString())).ToArray())
         Assert.Empty(Mensagens)
