@@ -170,7 +170,7 @@ Public Class frmFiltrosSP
     Catch e As Exception
       ' Any error while building the query or showing the row is reported in a message box, and
       ' the grid keeps what it showed before.
-      MsgBox(e.Message, 16, "InitSpecs General Error")
+      MsgBox(e.Message, MsgBoxStyle.Critical, "InitSpecs General Error")
     End Try
   End Sub
 
@@ -264,9 +264,9 @@ Public Class frmFiltrosSP
       grdSpecs.DataSource = SpecsDS.Tables(SpecsTName)
 
     Catch e As OleDbException
-      MsgBox(e.Message, 16, "Populate Specs SQL Error")
+      MsgBox(e.Message, MsgBoxStyle.Critical, "Populate Specs SQL Error")
     Catch e As Exception
-      MsgBox(e.Message, 16, "Populate Specs General Error")
+      MsgBox(e.Message, MsgBoxStyle.Critical, "Populate Specs General Error")
     End Try
   End Sub
 
@@ -623,9 +623,9 @@ Public Class frmFiltrosSP
       System.Diagnostics.Process.Start(MontagemFile)
     Catch ex As Exception
       If PubIdioma = "I" Then
-        MsgBox("The file '" & Trim(MontagemFile) & "' does not exist on this location!", 16, "File not found")
+        MsgBox("The file '" & Trim(MontagemFile) & "' does not exist on this location!", MsgBoxStyle.Critical, "File not found")
       Else
-        MsgBox("O ficheiro '" & Trim(MontagemFile) & "' não existe neste local!", 16, "Ficheiro não localizado")
+        MsgBox("O ficheiro '" & Trim(MontagemFile) & "' não existe neste local!", MsgBoxStyle.Critical, "Ficheiro não localizado")
       End If
     End Try
     Me.Cursor = Cursors.Default

@@ -144,9 +144,9 @@ Partial Friend Class frmFiltrosWU
             Command.Dispose()
             Connection.Dispose()
         Catch ex As Data.OleDb.OleDbException
-            MsgBox(ex.Message, 16, "Populate Referencias SQL Error")
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Populate Referencias SQL Error")
         Catch exg As Exception
-            MsgBox(exg.Message, 16, "Populate Referencias General Error")
+            MsgBox(exg.Message, MsgBoxStyle.Critical, "Populate Referencias General Error")
         End Try
     End Sub
 
@@ -178,9 +178,9 @@ Partial Friend Class frmFiltrosWU
             ' explicitly.
             SincronizaNotas()
         Catch ex As System.Data.OleDb.OleDbException
-            MsgBox(ex.Message, 16, "Populate Aplicacoes SQL Error")
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Populate Aplicacoes SQL Error")
         Catch exg As System.Exception
-            MsgBox(exg.Message, 16, "Populate Aplicacoes General Error")
+            MsgBox(exg.Message, MsgBoxStyle.Critical, "Populate Aplicacoes General Error")
         End Try
         Me.Cursor = System.Windows.Forms.Cursors.Default
     End Sub
@@ -209,9 +209,9 @@ Partial Friend Class frmFiltrosWU
             NotasConnection.Dispose()
             grdNotas.DataSource = NotasDS.Tables(NotasTName)
         Catch ex As System.Data.OleDb.OleDbException
-            MsgBox(ex.Message, 16, "Populate Notas SQL Error")
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Populate Notas SQL Error")
         Catch ex As System.Exception
-            MsgBox(ex.Message, 16, "Populate Notas General Error")
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Populate Notas General Error")
         End Try
     End Sub
     Private Sub FormatGridAplicacoes()
