@@ -86,9 +86,9 @@ Partial Friend Class frmFiltrosWU
     End Sub
 
     Private Sub PopulateReferencias()
-		Dim Command As New System.data.Oledb.OleDbCommand
-		Dim Connection As New System.data.Oledb.OleDbConnection
-		Dim Reader As System.data.Oledb.OleDbDataReader
+		Dim Command As New System.Data.OleDb.OleDbCommand
+		Dim Connection As New System.Data.OleDb.OleDbConnection
+		Dim Reader As System.Data.OleDb.OleDbDataReader
         Dim SQL As String
         Dim DR As DataRow 'Represents A Row Of DataTable
         Dim DR2 As DataRow 'Represents A Row Of DataTable
@@ -105,7 +105,7 @@ Partial Friend Class frmFiltrosWU
             SQL = SQL & ")) ORDER BY Equivalencias.[Referencia externa]"
             Connection.ConnectionString = PubConnectionString
             Connection.Open()
-            Command = New System.data.Oledb.OleDbCommand(SQL, Connection)
+            Command = New System.Data.OleDb.OleDbCommand(SQL, Connection)
             Command.Parameters.AddWithValue("?", CInt(PubCodigoMarcaProduzida))
             If PubReferencia <> "" Then
                 Command.Parameters.AddWithValue("?", Trim(PubReferencia))
@@ -152,8 +152,8 @@ Partial Friend Class frmFiltrosWU
 
 	Private Sub PopulateAplicacoes()
 		Me.Cursor = System.Windows.Forms.Cursors.WaitCursor
-        Dim Command As New System.data.Oledb.OleDbCommand
-        Dim Connection As New System.data.Oledb.OleDbConnection
+        Dim Command As New System.Data.OleDb.OleDbCommand
+        Dim Connection As New System.Data.OleDb.OleDbConnection
         Dim SQL As String
         Try
             Connection.ConnectionString = PubConnectionString
@@ -187,7 +187,7 @@ Partial Friend Class frmFiltrosWU
 
     ' The Datagrid will start at the first record Of the Datasource 
     Private Sub PopulateNotas()
-        Dim Command As New System.data.Oledb.OleDbCommand
+        Dim Command As New System.Data.OleDb.OleDbCommand
         ' With no type code nothing is queried, and the notes grid keeps what it last showed.
         If CodigoTipo = "" Then Exit Sub
         Try

@@ -14,7 +14,7 @@ Friend Class frmMenu
 
         ' This must run before Versao is built, since PubDataProducao is filled there. Its errors
         ' are shown by its own handlers and do not reach this Try.
-        Call getdadosempresa()
+        Call GetDadosEmpresa()
 
         Try
 
