@@ -577,7 +577,7 @@ Friend Class frmAplicacoes
         Me.Cursor = Cursors.Hand
     End Sub
     'Changes the cursor if hover the filters(natureza) grid
-    Private Sub grdFiltros_Leave(ByVal sender As Object, ByVal ne As System.EventArgs) Handles grdFiltros.MouseLeave
+    Private Sub grdFiltros_MouseLeave(ByVal sender As Object, ByVal ne As System.EventArgs) Handles grdFiltros.MouseLeave
         Me.Cursor = Cursors.Default
     End Sub
 

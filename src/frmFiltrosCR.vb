@@ -382,7 +382,7 @@ Friend Class frmFiltrosCR
         Cursor = System.Windows.Forms.Cursors.Hand
 
     End Sub
-    Private Sub grdEquis_Leave(ByVal sender As Object, ByVal ne As System.EventArgs) Handles grdEquis.MouseLeave
+    Private Sub grdEquis_MouseLeave(ByVal sender As Object, ByVal ne As System.EventArgs) Handles grdEquis.MouseLeave
 
         Cursor = System.Windows.Forms.Cursors.Default
 
