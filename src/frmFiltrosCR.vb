@@ -67,11 +67,8 @@ Friend Class frmFiltrosCR
 
     End Sub
     Private Sub FillByReference()
-        Dim ua As OleDb.OleDbCommand
         Dim uc As OleDb.OleDbConnection
         Dim da As OleDb.OleDbDataAdapter
-        Dim myException As OleDb.OleDbException
-        Dim oException As Exception
 
         Dim SQLtoExec As String
 
@@ -118,11 +115,9 @@ Friend Class frmFiltrosCR
 
             '----------------FORMATAR GRID---------------------------
             grdEquis.DataSource = EquisDS.Tables(EquisTName)
-        Catch omyException As OleDb.OleDbException
-            myException = omyException
+        Catch myException As OleDb.OleDbException
             MsgBox(myException.Message, MsgBoxStyle.Critical, "FillByReference SQL Error")
-        Catch ooException As Exception
-            oException = ooException
+        Catch oException As Exception
             MsgBox(oException.Message, MsgBoxStyle.Critical, "FillByReference General Error")
         End Try
 
@@ -144,12 +139,8 @@ Friend Class frmFiltrosCR
     End Sub
 
     Private Sub FillByMarca()
-        Dim ue As OleDb.OleDbCommand
         Dim uc As OleDb.OleDbConnection
         Dim da As OleDb.OleDbDataAdapter
-
-        Dim myException As OleDb.OleDbException
-        Dim oException As Exception
 
         Dim SQLtoExec As String
         Dim idMarca As Integer
@@ -195,13 +186,10 @@ Friend Class frmFiltrosCR
             '----------------FORMATAR GRID---------------------------
             grdEquis.DataSource = EquisDS.Tables(EquisTName)
 
-        Catch omyException As OleDb.OleDbException
-
-            myException = omyException
+        Catch myException As OleDb.OleDbException
             MsgBox(myException.Message, MsgBoxStyle.Critical, "FillByMarca SQL Error")
 
-        Catch ooException As Exception
-            oException = ooException
+        Catch oException As Exception
             MsgBox(oException.Message, MsgBoxStyle.Critical, "FillByMarca General Error")
         End Try
 
@@ -287,9 +275,6 @@ Friend Class frmFiltrosCR
         Dim ds As DataSet
         Dim SQL As String
 
-        Dim myException As OleDb.OleDbException
-        Dim oException As Exception
-
         Try
             SQL = "SELECT [Codigo da MarcaFiltro] as Codigo, [Marca do filtro] AS Marca " & _
                   "FROM MarcasFiltros WHERE [Codigo da MarcaFiltro] <> " & CStr(PubCodigoMarcaProduzida) & " ORDER BY [Marca do filtro]"
@@ -315,11 +300,9 @@ Friend Class frmFiltrosCR
             uc.Close()
             uc.Dispose()
             MarcasDisponiveis = True
-        Catch omyException As OleDb.OleDbException
-            myException = omyException
+        Catch myException As OleDb.OleDbException
             MsgBox(myException.Message, MsgBoxStyle.Critical, "Populate Marcas SQL Error")
-        Catch ooException As Exception
-            oException = ooException
+        Catch oException As Exception
             MsgBox(oException.Message, MsgBoxStyle.Critical, "Populate Marcas General Error")
         End Try
 
