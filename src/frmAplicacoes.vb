@@ -221,7 +221,6 @@ Friend Class frmAplicacoes
         Me.Cursor = Cursors.WaitCursor
 
         Dim SQL As String
-        Dim cmd As System.Data.OleDb.OleDbCommand
 
         Try
 
@@ -263,7 +262,6 @@ Friend Class frmAplicacoes
 
     Private Sub PopulateFiltros()
         Dim SQL As String
-        Dim cmd As System.Data.OleDb.OleDbCommand
 
         'This marvel will find filters based on equivalences, applications, etc
         Try
@@ -539,7 +537,6 @@ Friend Class frmAplicacoes
             'Verifica se a cel não é vazia e chama os filtros
             Cel = grdFiltros.CurrentCell()
             Row = Cel.RowNumber()
-            Cel = grdFiltros.CurrentCell()
             Colum = Cel.ColumnNumber()
             ' Moving the current cell back to column 0 means a second click on the same reference
             ' changes the cell again and raises this event again. The nested event sees column 0

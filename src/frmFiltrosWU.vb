@@ -196,7 +196,7 @@ Partial Friend Class frmFiltrosWU
             NotasConnection.Open()
             ' In Access a comparison with Null is not true, so rows where both Notas and Ano are
             ' empty or null are left out.
-            NotasSQL = "" & "SELECT Notas, Ano FROM Variantes INNER JOIN Aplicacoes ON " & "(Variantes.Ordem = Aplicacoes.Ordem) AND " & "(Variantes.[Codigo do tipo] = Aplicacoes.[Codigo do tipo]) " & " WHERE Variantes.[Codigo do tipo] = ?" & " AND Aplicacoes.Referencia = ?" & " AND (Notas > '' OR Ano > '') ORDER BY Variantes.Ordem"
+            NotasSQL = "SELECT Notas, Ano FROM Variantes INNER JOIN Aplicacoes ON " & "(Variantes.Ordem = Aplicacoes.Ordem) AND " & "(Variantes.[Codigo do tipo] = Aplicacoes.[Codigo do tipo]) " & " WHERE Variantes.[Codigo do tipo] = ?" & " AND Aplicacoes.Referencia = ?" & " AND (Notas > '' OR Ano > '') ORDER BY Variantes.Ordem"
             NotasDS.Clear()
             Command = New System.Data.OleDb.OleDbCommand(NotasSQL, NotasConnection)
             Command.Parameters.AddWithValue("?", CInt(CodigoTipo))

@@ -27,8 +27,8 @@ Friend Class frmInfo
         ' Cleared first so that a failed load leaves the box empty.
         Logo.Image = Nothing
         ' No separator is added: with CurDir "C:\Cat", PubImagemMarca must be like "\logo.jpg".
-        Dim XX As String = CurDir() + PubImagemMarca
-        Logo.Image = Image.FromFile(XX)
+        Dim PathImagem As String = CurDir() + PubImagemMarca
+        Logo.Image = Image.FromFile(PathImagem)
         ' Only "I" switches; any other value keeps the designer's Portuguese texts.
         If PubIdioma = "I" Then 'em ingles
             lblEndereco.Text = "Address:"
