@@ -12,9 +12,9 @@ Module Module1
     Public PubCodigoMarcaProduzida As Short
     Public PubReferencia As String = ""
     ''' <summary>
-    ''' The language code is kept as text; CStr(1) makes the default "1".
+    ''' The language code is kept as text; the default is "1".
     ''' </summary>
-    Public PubIdioma As String = CStr(1)
+    Public PubIdioma As String = "1"
     Public PubLocalImagem As String
     Public PubMarcaProduzida As String
     Public PubNomeEmpresa As String = ""

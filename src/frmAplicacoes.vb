@@ -120,7 +120,7 @@ Friend Class frmAplicacoes
 
             Do While reader.Read
                 RowM = Marcas.NewRow
-                RowM("Codigo da MarcaVE") = CInt(reader("Codigo da MarcaVE"))
+                RowM("Codigo da MarcaVE") = reader("Codigo da MarcaVE")
                 RowM("Marca") = reader("Marca")
                 Marcas.Rows.Add(RowM)
             Loop
@@ -186,7 +186,7 @@ Friend Class frmAplicacoes
 
             Do While reader.Read
                 RowMD = Modelos.NewRow
-                RowMD("Codigo do modelo") = CInt(reader("Codigo do modelo"))
+                RowMD("Codigo do modelo") = reader("Codigo do modelo")
                 RowMD("Modelo") = reader("Modelo")
                 Modelos.Rows.Add(RowMD)
             Loop
@@ -280,7 +280,7 @@ Friend Class frmAplicacoes
                 "FROM ((Aplicacoes INNER JOIN Equivalencias ON Aplicacoes.Referencia =  Equivalencias.Referencia) INNER JOIN Filtros ON Equivalencias.Referencia =  Filtros.Referencia) " & _
                 "INNER JOIN Variantes ON (Aplicacoes.Ordem = Variantes.Ordem) AND  (Aplicacoes.[Codigo do tipo] = Variantes.[Codigo do tipo]) " & _
                 " WHERE Aplicacoes.[Codigo do tipo] = " & CodigoTipo & _
-                " AND Equivalencias.[Codigo da MarcaFiltro] = " & CInt(PubCodigoMarcaProduzida) & _
+                " AND Equivalencias.[Codigo da MarcaFiltro] = " & PubCodigoMarcaProduzida & _
                 " AND Filtros.Activo = True "
             ' The fixed In (1,2,3,4) list always produces columns named 1 to 4, even when a type
             ' has no reference. The grid's column styles map to exactly these names.
@@ -321,7 +321,7 @@ Friend Class frmAplicacoes
             .BackColor = System.Drawing.Color.GhostWhite
             ' The style applies only while this equals the name of the table bound to the grid.
             .MappingName = AplicacoesTName
-            .HeaderBackColor = (System.Drawing.ColorTranslator.FromHtml("#01A8DC"))
+            .HeaderBackColor = System.Drawing.ColorTranslator.FromHtml("#01A8DC")
             .HeaderForeColor = System.Drawing.Color.White
         End With
 

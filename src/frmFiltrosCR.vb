@@ -47,7 +47,7 @@ Friend Class frmFiltrosCR
 
         Dim fullpath As String = CurDir() & PubImagemMarca
 
-        Logo.Image = (System.Drawing.Image.FromFile(fullpath))
+        Logo.Image = System.Drawing.Image.FromFile(fullpath)
 
         PubReferencia = ""
 
@@ -352,7 +352,7 @@ Friend Class frmFiltrosCR
         SelRow = grdEquis.CurrentCell.RowNumber
         SelCol = grdEquis.CurrentCell.ColumnNumber
         If SelCol = 2 Then
-            PubReferencia = Trim(CStr((grdEquis.Item(SelRow, SelCol))))
+            PubReferencia = Trim(CStr(grdEquis.Item(SelRow, SelCol)))
             Cursor = System.Windows.Forms.Cursors.WaitCursor
             frm = New frmFiltrosSP
             frm.ShowDialog()

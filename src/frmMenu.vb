@@ -168,7 +168,7 @@ Friend Class frmMenu
                 PubCodigoPostalEmpresa = rdr("Codigo Postal")
                 ' Lookup by name falls back to a case-insensitive match, so "Marca Produzida" and
                 ' "Home Page" still find the selected columns.
-                PubCodigoMarcaProduzida = CStr(rdr("Marca Produzida"))
+                PubCodigoMarcaProduzida = rdr("Marca Produzida")
                 PubMarcaProduzida = rdr("Marca do filtro")
                 PubTelefones = rdr("Telefones")
                 PubFax = rdr("Fax")
